@@ -103,6 +103,7 @@ Public Class Form1
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Timer1.Stop()
         MessageBox.Show("hello")
     End Sub
 End Class

@@ -57,4 +57,21 @@ Public Class Form3
 
     End Sub
 
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+
+        Dim userInput As String = InputBox("Enter the color name: ")
+        Dim strinput As String = LCase(userInput)
+
+        ' Convert the color name to a Color object
+        Dim selectedColor As Color = Color.FromName(strinput)
+
+        publictext = selectedColor
+        Me.ForeColor = publictext
+
+        Form1.ForeColor = publictext
+        Form2.ForeColor = publictext
+        Form4.ForeColor = publictext
+
+    End Sub
+
 End Class

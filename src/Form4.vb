@@ -6,8 +6,8 @@ Public Class Form4
     ''' comma inside the text shifts the fields.
     ''' </summary>
     Sub LoadReminders()
-        If File.Exists("reminders.txt") Then
-            Dim lines As String() = File.ReadAllLines("reminders.txt")
+        If File.Exists("reminder.txt") Then
+            Dim lines As String() = File.ReadAllLines("reminder.txt")
             For Each line As String In lines
                 Dim parts As String() = line.Split(","c)
                 Dim text As String = parts(0).Trim()

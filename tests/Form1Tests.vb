@@ -16,8 +16,8 @@ Public Class Form1Tests
         Assert.Equal("the Gerbil", main.Label2.Text)
     End Sub
 
-    <Fact> Sub ChangeNameSetsNameAndSpecies()
-        Answering(AddressOf Forms.Form1.Show)
+    <Fact> Sub HelloShowsOnceThenChangeNameSetsNameAndSpecies()
+        Assert.Equal({"hello"}, Answering(AddressOf Forms.Form1.Show))
         Dim said = Answering(AddressOf Forms.Form1.Button1.PerformClick, "Pip", "Hamster")
         Assert.Equal({"Enter the name for your pet: ", "Operation Complete", "Enter the species of your pet: ", "Operation Complete"}, said)
         Assert.Equal("Pip", Forms.Form1.Label1.Text)

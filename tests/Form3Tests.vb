@@ -22,4 +22,13 @@ Public Class Form3Tests
             Assert.Equal(Color.Red, window.BackColor)
         Next
     End Sub
+
+    <Fact> Sub ChangeTextColourColoursTheFourFormsText()
+        Answering(AddressOf Forms.Form1.Show)
+        Forms.Form1.customise.PerformClick()
+        Answering(AddressOf Forms.Form3.Button2.PerformClick, "Blue")
+        For Each window As Form In {Forms.Form3, Forms.Form1, Forms.Form2, Forms.Form4}
+            Assert.Equal(Color.Blue, window.ForeColor)
+        Next
+    End Sub
 End Class

@@ -16,4 +16,10 @@ Public Class Form4Tests
         Assert.Equal("Please provide a valid date with the format (2024-11-14): YYYY-MM-DD", said(2))
         Assert.Equal({"Old news,2020-01-01,2020-01-01", "Feed Gerald,2026-12-20,2026-12-24"}, File.ReadAllLines("reminder.txt"))
     End Sub
+
+    <Fact> Sub LoadRemindersReadsTheFileGeraldReminderWrites()
+        ' A line with fewer than three fields throws.
+        File.WriteAllText("reminder.txt", "Feed Gerald" & Environment.NewLine)
+        Assert.Throws(Of IndexOutOfRangeException)(AddressOf Forms.Form4.LoadReminders)
+    End Sub
 End Class
