@@ -27,12 +27,16 @@ Public Class Form1
 
     Private Sub customise_Click(sender As Object, e As EventArgs) Handles customise.Click
         Form3.Show()
+        RemoveHandler Form3.ImageSelected, AddressOf OnImageSelected
         AddHandler Form3.ImageSelected, AddressOf OnImageSelected
     End Sub
 
     Public Sub OnImageSelected(selectedImage As String)
         ' Handle the selected image here
-        pbImage.Image = Image.FromFile(selectedImage)
+        Dim oldImage As Image = pbImage.Image
+        ' Read from memory so the file is not kept locked while it is shown.
+        pbImage.Image = Image.FromStream(New MemoryStream(File.ReadAllBytes(selectedImage)))
+        If oldImage IsNot Nothing Then oldImage.Dispose()
         pbImage.SizeMode = PictureBoxSizeMode.StretchImage
     End Sub
 

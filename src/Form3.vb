@@ -44,7 +44,8 @@ Public Class Form3
 
         ' Convert the color name to a Color object
         Dim selectedColor As Color = Color.FromName(strinput)
-
+        ' An unknown name or a cancelled box gives a colour with no alpha, which a form can't take.
+        If selectedColor.A = 0 Then Return
 
         publiccolor = selectedColor
         Me.BackColor = publiccolor
@@ -64,6 +65,7 @@ Public Class Form3
 
         ' Convert the color name to a Color object
         Dim selectedColor As Color = Color.FromName(strinput)
+        If selectedColor.A = 0 Then Return
 
         publictext = selectedColor
         Me.ForeColor = publictext

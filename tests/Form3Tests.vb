@@ -21,6 +21,8 @@ Public Class Form3Tests
         For Each window As Form In {Forms.Form3, Forms.Form1, Forms.Form2, Forms.Form4}
             Assert.Equal(Color.Red, window.BackColor)
         Next
+        Answering(AddressOf Forms.Form3.Button1.PerformClick, "rde")
+        Assert.Equal(Color.Red, Forms.Form1.BackColor)
     End Sub
 
     <Fact> Sub ChangeTextColourColoursTheFourFormsText()
@@ -30,5 +32,7 @@ Public Class Form3Tests
         For Each window As Form In {Forms.Form3, Forms.Form1, Forms.Form2, Forms.Form4}
             Assert.Equal(Color.Blue, window.ForeColor)
         Next
+        Answering(AddressOf Forms.Form3.Button2.PerformClick, "rde")
+        Assert.Equal(Color.Blue, Forms.Form1.ForeColor)
     End Sub
 End Class
