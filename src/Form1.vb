@@ -48,7 +48,7 @@ Public Class Form1
         ' Declare object
         Dim reminderText As New List(Of String)
         Dim reminderDate As New List(Of Date)
-        Dim creationDate As New List(Of Date)
+        Dim actualDate As New List(Of Date)
 
         ' Read file
         If System.IO.File.Exists("reminder.txt") = True Then
@@ -72,7 +72,7 @@ Public Class Form1
                     ' The three lists are always added to together, so index i refers to the same
                     ' reminder in each.
                     reminderDate.Add(date1)
-                    creationDate.Add(date2)
+                    actualDate.Add(date2)
                 End If
             Next
 
@@ -86,7 +86,7 @@ Public Class Form1
 
                     ' Set the icon properties
                     notifyIcon.Icon = SystemIcons.Information ' Use a default icon
-                    notifyIcon.BalloonTipTitle = "Reminder For: " & creationDate(i)
+                    notifyIcon.BalloonTipTitle = "Reminder For: " & actualDate(i)
                     notifyIcon.BalloonTipText = reminderText(i)
                     ' The icon must be visible for the balloon to show; the Sleep below keeps it
                     ' alive for the 5000 ms timeout, holding this thread five seconds per reminder

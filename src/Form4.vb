@@ -12,7 +12,7 @@ Public Class Form4
                 Dim parts As String() = line.Split(","c)
                 Dim text As String = parts(0).Trim()
                 Dim remindDate As String = DateTime.Parse(parts(1).Trim())
-                Dim reminderDetails As String = DateTime.Parse(parts(2).Trim())
+                Dim actualDate As String = DateTime.Parse(parts(2).Trim())
             Next
 
         End If
@@ -24,18 +24,17 @@ Public Class Form4
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim reminderDate, reminderDetails As String
-        Dim day, detail As Date
+        Dim reminderText, reminderDate As String
+        Dim day, actualDate As Date
 
-        ' The text answer goes into reminderDate and the first date into reminderDetails.
-        reminderDate = InputBox("What do you want to be reminded about?")
-        reminderDetails = InputBox("What date will you be reminded on? (ex.YYYY-MM-DD)")
+        reminderText = InputBox("What do you want to be reminded about?")
+        reminderDate = InputBox("What date will you be reminded on? (ex.YYYY-MM-DD)")
 
         ' Reprompts until the input parses. Parsing follows the current culture, so formats other
         ' than YYYY-MM-DD pass too.
-        While Not DateTime.TryParse(reminderDetails, day)
+        While Not DateTime.TryParse(reminderDate, day)
             MessageBox.Show("Please provide a valid date with the format (2024-11-14): YYYY-MM-DD")
-            reminderDetails = InputBox("What date will you be reminded on? (ex.YYYY-MM-DD)")
+            reminderDate = InputBox("What date will you be reminded on? (ex.YYYY-MM-DD)")
         End While
 
 
@@ -43,19 +42,19 @@ Public Class Form4
 
         secondDate = InputBox("What date is your reminder for? (ex.YYYY-MM-DD)")
 
-        While Not DateTime.TryParse(secondDate, detail)
+        While Not DateTime.TryParse(secondDate, actualDate)
             MessageBox.Show("Please provide a valid date with the format (2024-11-14): YYYY-MM-DD")
             secondDate = InputBox("What date is your reminder for? (ex.YYYY-MM-DD)")
         End While
 
-        MessageBox.Show("You will be reminded the text " & reminderDate & ", on " & day & " for the actual date " & detail & ".")
+        MessageBox.Show("You will be reminded the text " & reminderText & ", on " & day & " for the actual date " & actualDate & ".")
 
         Dim dates As New List(Of String)
         Dim parseddates1, parseddates2 As New List(Of Date)
 
         ' Saves the strings as typed rather than the parsed dates, e.g.
         ' "Feed,2024-11-14,2024-11-20".
-        Dim reminderEntry As String = reminderDate & "," & reminderDetails & "," & secondDate
+        Dim reminderEntry As String = reminderText & "," & reminderDate & "," & secondDate
         File.AppendAllText("reminder.txt", reminderEntry & Environment.NewLine)
 
     End Sub
