@@ -49,9 +49,6 @@ Public Class Form4
 
         MessageBox.Show("You will be reminded the text " & reminderText & ", on " & day & " for the actual date " & actualDate & ".")
 
-        Dim dates As New List(Of String)
-        Dim parseddates1, parseddates2 As New List(Of Date)
-
         ' Saves the strings as typed rather than the parsed dates, e.g.
         ' "Feed,2024-11-14,2024-11-20".
         Dim reminderEntry As String = reminderText & "," & reminderDate & "," & secondDate
